@@ -736,6 +736,20 @@ L0:
     End Sub
 
     ''' <summary>
+    ''' A press on a slot's name box Text01..Text20 makes it the slot of the ListCom1 menu and shows the
+    ''' menu there. Text00 and TextBox1 name no slot.
+    ''' </summary>
+    Private Sub text_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim wNo As Integer = Val(Mid(CType(sender, Control).Name, 5))
+        If wNo < 1 Or 20 < wNo Then Exit Sub
+
+        NowIndx = wNo
+        ListCom1.Left = CType(sender, Control).Left
+        ListCom1.Top = CType(sender, Control).Bottom
+        ListCom1.Visible = True
+    End Sub
+
+    ''' <summary>
     ''' The right button shows the EXIF text beside the pointer. Other buttons open Stdy2Sub with
     ''' the slot's file and rotation mark.
     ''' </summary>
@@ -962,7 +976,7 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Wires pict_MouseDown and labe_Click to every PictureBox and Label by type. On Error Resume
+    ''' Wires pict_MouseDown, labe_Click and text_MouseDown to every PictureBox, Label and TextBox by type. On Error Resume
     ''' Next lets a missing or short ini keep the defaults.
     ''' </summary>
     Private Sub StdyFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -974,6 +988,8 @@ L0:
 
             ElseIf cont.GetType() Is GetType(Windows.Forms.Label) Then
                 AddHandler CType(cont, Label).Click, AddressOf labe_Click
+            ElseIf cont.GetType() Is GetType(Windows.Forms.TextBox) Then
+                AddHandler CType(cont, TextBox).MouseDown, AddressOf text_MouseDown
             End If
         Next cont
 

@@ -136,6 +136,14 @@ Module Gui
         Return main
     End Function
 
+    ''' <summary>Starts behind the check and shows folder's first page as the chooser's サムネイル does.</summary>
+    Function ShowFolder(folder As String) As StdyFrm
+        Dim main As StdyFrm = StartBehind(folder)
+        main.ComRef2.PerformClick()
+        Forms.myFiSel.ComDispGo.PerformClick()
+        Return main
+    End Function
+
     Function Priv(target As Object, name As String) As Object
         Return target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(target)
     End Function
