@@ -78,7 +78,7 @@ Friend Class Stdy2Sub
 			kReaded = 0
 			Try
 				' This constructor asks for read and write access, so a read-only file fails here.
-				' It is then loaded by FromFile below, and the title is marked ReadOnly.
+				' It is then opened for reading only below, and the title is marked ReadOnly.
 				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open)
 					TheImg = System.Drawing.Image.FromStream(fs)
 					fs.Close()
@@ -87,7 +87,9 @@ Friend Class Stdy2Sub
 			Catch ex As Exception 
 			End Try
 			If kReaded = 0 Then 
-				TheImg = System.Drawing.Image.FromFile(GazoFile)
+				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+					TheImg = System.Drawing.Image.FromStream(fs)
+				End Using
 				Me.Text = Me.Text & " ←ReadOnly"
 			End If
 			

@@ -195,7 +195,8 @@ Friend Class StdyFrm
                 End If
                 subPict1Thumb(iii)
             Else                        ';Hi-Quality
-                wBit1 = New Bitmap(GazoFNm)
+                Dim weFS As New System.IO.FileStream(GazoFNm, IO.FileMode.Open, IO.FileAccess.Read)
+                wBit1 = New Bitmap(weFS)
                 ix1 = wBit1.Width
                 iy1 = wBit1.Height
                 ' Wider than 1.34:1 fits the slot width, otherwise the slot height. With a 193x145
@@ -207,6 +208,7 @@ Friend Class StdyFrm
                 End If
                 ' subPict1Hi drew its own copy, so the full-size bitmap is released here.
                 wBit1.Dispose()
+                weFS.Close()
             End If
             System.Windows.Forms.Application.DoEvents()
 

@@ -46,7 +46,9 @@ Public Class stdy3sub
 
         Dim pstu As String
         pstu = StdyFrm.Text00.Text & "\" & fnTb(1)
-        PictureBox1.Image = Image.FromFile(pstu)
+        Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
+            PictureBox1.Image = Image.FromStream(fs)
+        End Using
 
         Dim px, py As Integer
         px = PictureBox1.Width
@@ -122,7 +124,9 @@ Public Class stdy3sub
 
         Dim pstu As String
         pstu = StdyFrm.Text00.Text & "\" & fnTb(fnNow)
-        PictureBox1.Image = Image.FromFile(pstu)
+        Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
+            PictureBox1.Image = Image.FromStream(fs)
+        End Using
         Label1.Text = "(" & fnNow & ")"
 
     End Sub
