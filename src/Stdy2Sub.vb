@@ -79,8 +79,9 @@ Friend Class Stdy2Sub
 			Try
 				' This constructor asks for read and write access, so a read-only file fails here.
 				' It is then opened for reading only below, and the title is marked ReadOnly.
+				' The picture is copied while its stream is open, so it stays drawable once the stream closes.
 				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open)
-					TheImg = System.Drawing.Image.FromStream(fs)
+					TheImg = New Bitmap(System.Drawing.Image.FromStream(fs))
 					fs.Close()
 				End Using
 				kReaded = 1
@@ -88,7 +89,7 @@ Friend Class Stdy2Sub
 			End Try
 			If kReaded = 0 Then 
 				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-					TheImg = System.Drawing.Image.FromStream(fs)
+					TheImg = New Bitmap(System.Drawing.Image.FromStream(fs))
 				End Using
 				Me.Text = Me.Text & " ←ReadOnly"
 			End If
@@ -701,8 +702,9 @@ L0:
 		Dim wdCX, wdCY As Integer
 		If kSyksyo = 0 Then Exit Sub
 		If argRot = 0 Then Exit Sub
-		wdCX = Pict2.Width
-		wdCY = Pict2.Height
+		' The shown bitmap's own size: Mono's AutoSize box may not have followed a new image yet.
+		wdCX = Pict2.Image.Width
+		wdCY = Pict2.Image.Height
 		Dim Matx As New Drawing2D.Matrix
 		If argRot = -1 Then
 			' Translate is prepended, so points shift first and then rotate: (x, y) becomes (y, W

@@ -47,7 +47,7 @@ Public Class stdy3sub
         Dim pstu As String
         pstu = StdyFrm.Text00.Text & "\" & fnTb(1)
         Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
-            PictureBox1.Image = Image.FromStream(fs)
+            PictureBox1.Image = New Bitmap(Image.FromStream(fs))
         End Using
 
         Dim px, py As Integer
@@ -125,7 +125,7 @@ Public Class stdy3sub
         Dim pstu As String
         pstu = StdyFrm.Text00.Text & "\" & fnTb(fnNow)
         Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
-            PictureBox1.Image = Image.FromStream(fs)
+            PictureBox1.Image = New Bitmap(Image.FromStream(fs))
         End Using
         Label1.Text = "(" & fnNow & ")"
 
