@@ -59,23 +59,35 @@ Module Gui
     End Sub
 
     ''' <summary>
-    ''' Every tick of a timer started before a modal call: the first open form that answers to
-    ''' handle is handed to it, and the timer stops when it returns True.
+    ''' Opens the viewer (Stdy2Sub, modal) by open, runs steps on it from a timer inside its modal loop,
+    ''' then closes it. A failure in steps is thrown here, after the viewer has closed; opens False
+    ''' expects open to refuse the viewer.
     ''' </summary>
-    Sub WhileModal(handle As Func(Of Form, Boolean), modal As Action)
+    Sub InViewer(open As Action, steps As Action(Of Stdy2Sub), Optional opens As Boolean = True)
+        Dim failed As Exception = Nothing
+        Dim ran As Boolean = False
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If handle(f) Then t.Stop() : Exit For
-                               Next
+                               Dim v As Stdy2Sub = Forms.Stdy2Sub
+                               If Not v.Visible Then Exit Sub
+                               t.Stop()
+                               ran = True
+                               Try
+                                   steps(v)
+                               Catch ex As Exception
+                                   failed = ex
+                               End Try
+                               If v.Visible Then v.Close()
                            End Sub
         t.Start()
         Try
-            modal()
+            open()
         Finally
             t.Stop()
             t.Dispose()
         End Try
+        If failed IsNot Nothing Then Throw failed
+        Assert.Equal(opens, ran)
     End Sub
 
     ''' <summary>Runs modal, closes every message box that it shows and returns their texts.</summary>

@@ -47,11 +47,37 @@ Public Class HiQualityAndSlideshowTests
                     Loop
                     Assert.Equal({"(0)" & Color.Red.ToArgb(), "(1)" & Color.Red.ToArgb(), "(2)" & Color.Lime.ToArgb(), "(3)" & Color.Blue.ToArgb()}, seen)
                     Assert.Equal("Go", show.Button1.Text)
+                    ' A run that reached the last starts again from the first.
+                    show.Button1.PerformClick()
+                    Do While show.Label1.Text = "(3)"
+                        Application.DoEvents()
+                    Loop
+                    Assert.Equal("(1)", show.Label1.Text)
+                    show.Button1.PerformClick()
 
                     show.TextBox1.Text = "300"
                     show.Close()
                     Assert.Equal(300, main.Tim3Intval)
                     Assert.Equal(FormWindowState.Normal, main.WindowState)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Sub SlideshowRefusesAFirstPictureOver1400OrNoPictures()
+        Dim folder As String = Gui.NewFolder()
+        Gui.Picture(IO.Path.Combine(folder, "a.gif"), 1500, 100)
+        Gui.Run(Sub()
+                    Dim main As StdyFrm = Gui.ShowFolder(folder)
+                    main.ButtAnime.PerformClick()
+                    Assert.Equal("大ｻｲｽﾞ画像は対象外", Gui.Forms.stdy3sub.Label1.Text)
+                    Assert.False(Gui.Forms.stdy3sub.Button1.Enabled)
+                    Gui.Forms.stdy3sub.Close()
+
+                    IO.File.Delete(IO.Path.Combine(folder, "a.gif"))
+                    main.ComRef2.PerformClick()
+                    Gui.Forms.myFiSel.ComDispGo.PerformClick()
+                    Assert.Equal({"ｱﾆﾒ：画像ﾌｫﾙﾀﾞの設定が不十分,ｻﾑﾈｲﾙ再表示など"}, Gui.MsgTexts(Sub() main.ButtAnime.PerformClick()))
+                    Assert.Equal("no Picture", Gui.Forms.stdy3sub.Label1.Text)
                 End Sub)
     End Sub
 End Class
