@@ -242,8 +242,7 @@ lbl091:
 
         argMoj = "no"
 
-        Dim weFS As New System.IO.FileStream(argNam, IO.FileMode.Open, IO.FileAccess.Read)
-        Dim weImg As Bitmap = Bitmap.FromStream(weFS, False, False)
+        Dim weImg As Bitmap = Bitmap.FromFile(IO.Path.GetFullPath(argNam))
         Dim iii, UB1, iX1, iY1, iUU As Integer
         Dim imaOut1 As Image
         Dim buf(8) As Byte
@@ -290,9 +289,8 @@ lbl091:
             argMoj = "yes"
         End If
 
-        weImg = Nothing
-        ' Closing the stream releases the file, so it can later be copied or moved.
-        weFS.Close()
+        ' Disposing the picture releases the file, so it can later be copied or moved.
+        weImg.Dispose()
         Exit Sub
 
 L0:
@@ -844,8 +842,7 @@ lbl091:
 
         argMoj = ""
 
-        Dim weFS As New System.IO.FileStream(argNam, IO.FileMode.Open, IO.FileAccess.Read)
-        Dim weImg As Bitmap = Bitmap.FromStream(weFS, False, False)
+        Dim weImg As Bitmap = Bitmap.FromFile(IO.Path.GetFullPath(argNam))
         Dim iii, UB1, iCnt As Integer
         Dim wex As String
         Dim wmje, wM1, wM2, wM3 As String
@@ -938,8 +935,7 @@ lbl091:
                  "size: " & weImg.Width & "×" & weImg.Height
         End If
 
-        weImg = Nothing
-        weFS.Close()
+        weImg.Dispose()
 
         ' The size line is added only when both sides were found.
         If wM3 <> "" And wO1 <> "" Then         ';size:
