@@ -68,6 +68,7 @@ Partial Class Stdy2Sub
 		'Pict2
 		'
 		Me.Pict2.BackColor = System.Drawing.Color.FromArgb(CType(190, Byte), CType(190, Byte), CType(190, Byte))
+		Me.Pict2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.Pict2.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Pict2.Location = New System.Drawing.Point(80, 80)
 		Me.Pict2.Name = "Pict2"

@@ -241,12 +241,12 @@ Friend Class Stdy2Sub
 			Me.Text = GazoFile & " (" & CStr(ImagSx) & "×" & CStr(ImagSy) & ") " & strRec
 			
 			
+			Pict2.Visible = True 
 			Dim wdChkY, wdChkX As Integer
 			wdChkX = (wdX - Pict2.Width) / 2
 			wdChkY = (wdY - Pict2.Height) / 2
 			Pict2.Left = wdChkX
 			Pict2.Top = wdChkY
-			Pict2.Visible = True 
 			tempBmp = Pict2.Image
 			
 			Me.Cursor = Cursors.Default
@@ -561,6 +561,7 @@ Friend Class Stdy2Sub
 		' Zoom items redraw from the unrotated TheImg, so the kept turn has to be applied again.
 		If (0 <= Index And Index <= 6 And kRotFlg <> 0) Then Call subRotImg(kRotFlg)
 		
+		Pict2.Visible = True 
 		Dim wdChkY, wdChkX As Integer
 		If intCenter = 1 Then 
 			wdChkY = (Me.Height - 27 - Pict2.Height) / 2
@@ -568,7 +569,6 @@ Friend Class Stdy2Sub
 			Pict2.Top = wdChkY
 			Pict2.Left = wdChkX
 		End If
-		Pict2.Visible = True 
 		' tempBmp follows the displayed bitmap for the RGB readout and the histogram. The
 		' histogram item leaves it unchanged.
 		If Index <= 8 Then tempBmp = Pict2.Image 

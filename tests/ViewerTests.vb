@@ -96,4 +96,37 @@ Public Class ViewerTests
                          End Sub)
                 End Sub)
     End Sub
+
+    ''' <summary>Pict2 sits in the middle of the viewer, and the screen there shows the bitmap's colour.</summary>
+    Private Shared Sub AssertCentredAndPainted(v As Stdy2Sub)
+        Gui.Pump(300)
+        Dim img As Bitmap = CType(v.Pict2.Image, Bitmap)
+        Assert.InRange(v.Pict2.Left, (v.Width - 8 - img.Width) \ 2 - 2, (v.Width - 8 - img.Width) \ 2 + 1)
+        Assert.InRange(v.Pict2.Top, (v.Height - 27 - img.Height) \ 2 - 2, (v.Height - 27 - img.Height) \ 2 + 1)
+        Dim mid As Point = v.Pict2.PointToScreen(New Point(v.Pict2.ClientSize.Width \ 2, v.Pict2.ClientSize.Height \ 2))
+        Using shot As New Bitmap(1, 1)
+            Using g As Graphics = Graphics.FromImage(shot)
+                g.CopyFromScreen(mid, Point.Empty, New Size(1, 1))
+            End Using
+            Dim want As Color = img.GetPixel(img.Width \ 2, img.Height \ 2)
+            Dim got As Color = shot.GetPixel(0, 0)
+            Assert.True(Math.Abs(CInt(want.R) - got.R) + Math.Abs(CInt(want.G) - got.G) + Math.Abs(CInt(want.B) - got.B) < 30,
+                        "screen " & got.ToString() & ", bitmap " & want.ToString())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub ViewerShowsTheFittedAndZoomedPictureCentredOnScreen()
+        Dim folder As String = Gui.NewFolder()
+        Gui.Picture(IO.Path.Combine(folder, "a.jpg"), 4000, 2500, Color.Blue)
+        Gui.Run(Sub()
+                    Dim main As StdyFrm = Gui.ShowFolder(folder)
+                    Open(main, main.Picture01, Sub(v)
+                                                   AssertCentredAndPainted(v)
+                                                   v.ListCom.SelectedIndex = 4
+                                                   Assert.Equal(New Size(1000, 625), v.Pict2.Image.Size)
+                                                   AssertCentredAndPainted(v)
+                                               End Sub)
+                End Sub)
+    End Sub
 End Class
