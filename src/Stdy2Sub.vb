@@ -30,6 +30,7 @@ Friend Class Stdy2Sub
 		Try
 			tempBmp = Nothing
 			Pict2.Image = Nothing
+			TheImg.Dispose()
 			TheImg = Nothing
 		Catch IgnoreErr As Exception 
 		End Try
@@ -363,7 +364,8 @@ Friend Class Stdy2Sub
 		' lets the same item be chosen twice in a row.
 		ListCom.SelectedIndex = -1
 		
-		wTitle = Me.Text
+		' The read-only marker is dropped so that the last word is the zoom label.
+		wTitle = Replace(Me.Text, "   (--ReadOnly)", "")
 		strBuff = wTitle.Split(New Char() {" "c})
 		
 		If Index = 0 Then 
@@ -534,14 +536,14 @@ Friend Class Stdy2Sub
 		ElseIf Index = 7 Then 
 			sntTxt = strBuff(UBound(strBuff))
 			Call subRotImg(-1)
-			' Only one pending turn is kept. A second turn in either direction clears it. The zoom
-			' items below reapply whatever turn remains after redrawing from TheImg.
-			If kRotFlg = 0 Then kRotFlg = -1 Else kRotFlg = 0
+			' kRotFlg keeps the net turn: -1, 0, +1, or 2 for a half turn. The zoom items below
+			' reapply it after redrawing from TheImg.
+			kRotFlg = (kRotFlg + 4) Mod 4 - 1
 			intCenter = 1
 		ElseIf Index = 8 Then 
 			sntTxt = strBuff(UBound(strBuff))
 			Call subRotImg(1)
-			If kRotFlg = 0 Then kRotFlg = 1 Else kRotFlg = 0
+			kRotFlg = (kRotFlg + 6) Mod 4 - 1
 			intCenter = 1
 		ElseIf Index = 9 Then
 			If funHistgrm() <> "ok" Then
@@ -560,6 +562,7 @@ Friend Class Stdy2Sub
 		
 		' Zoom items redraw from the unrotated TheImg, so the kept turn has to be applied again.
 		If (0 <= Index And Index <= 6 And kRotFlg <> 0) Then Call subRotImg(kRotFlg)
+		If (0 <= Index And Index <= 6 And kRotFlg = 2) Then Call subRotImg(1) : Call subRotImg(1)
 		
 		Pict2.Visible = True 
 		Dim wdChkY, wdChkX As Integer
@@ -652,6 +655,7 @@ L0:
 			Me.Cursor = Cursors.Default
 		Catch ex As Exception 
 			retStr = "error"
+			Me.Cursor = Cursors.Default
 		End Try
 		Return retStr
 	End Function
@@ -724,6 +728,7 @@ L0:
 		grph.Transform = Matx
 		grph.Clear(Me.BackColor)
 		grph.DrawImage(Pict2.Image, 0, 0, wdCX, wdCY)
+		grph.Dispose()
 		Pict2.Image = newImg
 		Pict2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize 
 		

@@ -195,20 +195,27 @@ Friend Class StdyFrm
                 End If
                 subPict1Thumb(iii)
             Else                        ';Hi-Quality
-                Dim weFS As New System.IO.FileStream(GazoFNm, IO.FileMode.Open, IO.FileAccess.Read)
-                wBit1 = New Bitmap(weFS)
-                ix1 = wBit1.Width
-                iy1 = wBit1.Height
-                ' Wider than 1.34:1 fits the slot width, otherwise the slot height. With a 193x145
-                ' slot, 4000x2500 gives 193x121 and 3000x4000 gives 109x145.
-                If ix1 > iy1 * 1.34 Then    ';横長
-                    subPict1Hi(iii, wBit1, ix, CInt(ix * iy1 / ix1))
-                Else                        ';高く(ABOUT44)
-                    subPict1Hi(iii, wBit1, CInt(iy * ix1 / iy1), iy)
-                End If
-                ' subPict1Hi drew its own copy, so the full-size bitmap is released here.
-                wBit1.Dispose()
-                weFS.Close()
+                ' A file that is gone or is no picture stops the loop like a thumbnail error.
+                Try
+                    Using weFS As New System.IO.FileStream(GazoFNm, IO.FileMode.Open, IO.FileAccess.Read)
+                        wBit1 = New Bitmap(weFS)
+                        ix1 = wBit1.Width
+                        iy1 = wBit1.Height
+                        ' Wider than 1.34:1 fits the slot width, otherwise the slot height. With a 193x145
+                        ' slot, 4000x2500 gives 193x121 and 3000x4000 gives 109x145.
+                        If ix1 > iy1 * 1.34 Then    ';横長
+                            subPict1Hi(iii, wBit1, ix, CInt(ix * iy1 / ix1))
+                        Else                        ';高く(ABOUT44)
+                            subPict1Hi(iii, wBit1, CInt(iy * ix1 / iy1), iy)
+                        End If
+                        ' subPict1Hi drew its own copy, so the full-size bitmap is released here.
+                        wBit1.Dispose()
+                        weFS.Close()
+                    End Using
+                Catch ex As Exception
+                    wext = "ｴﾗｰ"
+                    Exit For
+                End Try
             End If
             System.Windows.Forms.Application.DoEvents()
 
@@ -258,7 +265,8 @@ lbl091:
                 iY1 = iY1 + 1
                 UB1 = UBound(prop.Value)
                 Dim weMs As New System.IO.MemoryStream(UB1)
-                weMs.Write(prop.Value, 0, UB1)
+                weMs.Write(prop.Value, 0, UB1 + 1)
+                weMs.Position = 0
                 ThumbImg = Bitmap.FromStream(weMs)
                 weMs.Close()
                 weMs.Dispose()
@@ -295,6 +303,7 @@ lbl091:
 
 L0:
         argMoj = "ｴﾗｰ"
+        If weImg IsNot Nothing Then weImg.Dispose()
     End Sub
 
     ''' <summary>
@@ -869,7 +878,7 @@ lbl091:
                 wmje = wM1 & "："
                 If prop.Type = 1 Then
                 ElseIf prop.Type = 2 Then
-                    wCod = System.Text.Encoding.UTF7
+                    wCod = System.Text.Encoding.ASCII
                     wM2 = wCod.GetString(prop.Value)
                     wM2 = wM2.Trim(Chr(0))
                 ElseIf prop.Type = 3 Then
@@ -946,6 +955,7 @@ lbl091:
         Exit Sub
 L0:
         argMoj = "ｴﾗｰ"
+        If weImg IsNot Nothing Then weImg.Dispose()
     End Sub
 
     Private Sub StdyFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
@@ -1146,7 +1156,12 @@ L0:
             If wFcheck = "" Then
                 MkDir(Text00.Text & "CopyBox")
             End If
+            Err.Clear()
             FileCopy(Text00.Text & funText1(NowIndx), wFpat1)
+            If Err.Number <> 0 Then
+                MsgBox(Err.Description)
+                GoTo lbl099
+            End If
             LabMssg.Text = funText1(NowIndx) & "：(" & wFpat1 & ")へCopyした。"
             MsgBox(LabMssg.Text)
             CpFldr = wFpat1
@@ -1169,7 +1184,12 @@ L0:
             If wFcheck = "" Then
                 MkDir(Text00.Text & "DustBox")
             End If
+            Err.Clear()
             Rename(Text00.Text & wFpat2, Text00.Text & "DustBox\" & wFpat2)
+            If Err.Number <> 0 Then
+                MsgBox(Err.Description)
+                GoTo lbl099
+            End If
             LabMssg.Text = wFpat2 & "を(" & Text00.Text & "DustBox)へMoveした。"
             MsgBox(LabMssg.Text)
         End If

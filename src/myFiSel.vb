@@ -140,6 +140,8 @@ Err_Renamed:
 	End Sub
 	
 	Private Sub filLIST_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles filLIST.SelectedIndexChanged
+		' Relisting clears the selection and raises this with -1.
+		If filLIST.SelectedIndex < 0 Then Exit Sub
 		FName = filLIST.Items(filLIST.SelectedIndex)
 		LabDebug.Text = FName
 	End Sub

@@ -46,9 +46,13 @@ Public Class stdy3sub
 
         Dim pstu As String
         pstu = StdyFrm.Text00.Text & "\" & fnTb(1)
-        Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
-            PictureBox1.Image = New Bitmap(Image.FromStream(fs))
-        End Using
+        ' A file moved or deleted since the folder was listed is skipped.
+        Try
+            Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
+                PictureBox1.Image = New Bitmap(Image.FromStream(fs))
+            End Using
+        Catch ex As Exception
+        End Try
 
         Dim px, py As Integer
         px = PictureBox1.Width
@@ -124,9 +128,15 @@ Public Class stdy3sub
 
         Dim pstu As String
         pstu = StdyFrm.Text00.Text & "\" & fnTb(fnNow)
-        Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
-            PictureBox1.Image = New Bitmap(Image.FromStream(fs))
-        End Using
+        ' A file moved or deleted since the folder was listed is skipped, and the last picture stays.
+        Try
+            Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim oldImg As Image = PictureBox1.Image
+                PictureBox1.Image = New Bitmap(Image.FromStream(fs))
+                oldImg.Dispose()
+            End Using
+        Catch ex As Exception
+        End Try
         Label1.Text = "(" & fnNow & ")"
 
     End Sub

@@ -17,6 +17,15 @@ Public Class HiQualityAndSlideshowTests
                     Assert.Equal(New Size(ix, CInt(ix * 2500 / 4000)), main.Picture01.Size)
                     Assert.Equal(New Size(CInt(iy * 3000 / 4000), iy), main.Picture02.Size)
                     Assert.Null(main.Picture03.Image)
+
+                    ' A listed file that is no picture stops the run with the message, not an exception.
+                    IO.File.WriteAllText(IO.Path.Combine(folder, "b.jpg"), "not a picture")
+                    Assert.Equal({"ReadOnlyﾌｧｲﾙの場合、Hi.Qualityにﾁｪｯｸ　" & vbCrLf & "(または,その他ｴﾗｰ)"},
+                                 Gui.MsgTexts(Sub() main.ComAllDsp.PerformClick()))
+                    Assert.NotNull(main.Picture01.Image)
+                    Assert.Null(main.Picture02.Image)
+                    Assert.True(main.ComAllDsp.Enabled AndAlso Not main.ComDispCan.Enabled)
+                    Assert.Equal(Cursors.Default, main.Cursor)
                 End Sub)
     End Sub
 
@@ -47,13 +56,20 @@ Public Class HiQualityAndSlideshowTests
                     Loop
                     Assert.Equal({"(0)" & Color.Red.ToArgb(), "(1)" & Color.Red.ToArgb(), "(2)" & Color.Lime.ToArgb(), "(3)" & Color.Blue.ToArgb()}, seen)
                     Assert.Equal("Go", show.Button1.Text)
-                    ' A run that reached the last starts again from the first.
+                    ' A run that reached the last starts again from the first; a file gone since the
+                    ' folder was listed is skipped, and the picture before it stays.
+                    IO.File.Delete(IO.Path.Combine(folder, "s2.bmp"))
                     show.Button1.PerformClick()
                     Do While show.Label1.Text = "(3)"
                         Application.DoEvents()
                     Loop
                     Assert.Equal("(1)", show.Label1.Text)
-                    show.Button1.PerformClick()
+                    until = Date.Now.AddSeconds(5)
+                    Do While show.Button1.Text = "Stop" AndAlso Date.Now < until
+                        Application.DoEvents()
+                    Loop
+                    Assert.Equal("(3)", show.Label1.Text)
+                    Assert.Equal(Color.Lime.ToArgb(), CType(show.PictureBox1.Image, Bitmap).GetPixel(5, 5).ToArgb())
 
                     show.TextBox1.Text = "300"
                     show.Close()
