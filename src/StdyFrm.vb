@@ -256,13 +256,13 @@ lbl091:
         Dim wex As String
 
         '指定されたプロパティが存在している？
-        iY1 = 0
+        iX1 = 0
         ' A property whose id reads 501B in hex is decoded as the thumbnail image; if it occurs
         ' more than once, the last one wins.
         For Each prop As Imaging.PropertyItem In weImg.PropertyItems
             wex = Hex(prop.Id)
             If wex = "501B" Then
-                iY1 = iY1 + 1
+                iX1 = iX1 + 1
                 UB1 = UBound(prop.Value)
                 Dim weMs As New System.IO.MemoryStream(UB1)
                 weMs.Write(prop.Value, 0, UB1 + 1)
@@ -273,22 +273,21 @@ lbl091:
             End If
         Next prop
         ' With no such property, the image is scaled to 184 wide for landscape or 144 high for
-        ' portrait. Here iY1 holds the width and iX1 the height. 4000x3000 gives 184x138, and
-        ' 3000x4000 gives 108x144.
-        If iY1 = 0 Then
+        ' portrait. 4000x3000 gives 184x138, and 3000x4000 gives 108x144.
+        If iX1 = 0 Then
             If weImg.Height < weImg.Width Then
-                iY1 = 184
-                iX1 = CInt(184 * (weImg.Height / weImg.Width))
+                iX1 = 184
+                iY1 = CInt(184 * (weImg.Height / weImg.Width))
             Else
-                iX1 = 144
-                iY1 = CInt(144 * (weImg.Width / weImg.Height))
+                iY1 = 144
+                iX1 = CInt(144 * (weImg.Width / weImg.Height))
             End If
 
-            Dim bmap1 As New Bitmap(iY1, iX1, Imaging.PixelFormat.Format24bppRgb)
+            Dim bmap1 As New Bitmap(iX1, iY1, Imaging.PixelFormat.Format24bppRgb)
             Dim g As Graphics = Graphics.FromImage(bmap1)
             ' Default interpolation keeps this path fast; the Hi-Quality path uses bicubic.
             g.InterpolationMode = Drawing2D.InterpolationMode.Default
-            g.DrawImage(weImg, 0, 0, iY1, iX1)
+            g.DrawImage(weImg, 0, 0, iX1, iY1)
             g.Dispose()
             ThumbImg = bmap1
 
@@ -770,8 +769,8 @@ L0:
 
         wNam = CType(sender, Control).Name
         ' The control's position turns the click offset into form coordinates for placing myMbox.
-        iY1 = CType(sender, Control).Left
-        iX1 = CType(sender, Control).Top
+        iX1 = CType(sender, Control).Left
+        iY1 = CType(sender, Control).Top
         myMbox.Close()
 
         LabMssg.Text = wNam
@@ -800,8 +799,8 @@ L0:
 
                 myMbox.Label1.Text = wO1
                 myMbox.Text = wFNam
-                myMbox.Left = e.X + iY1
-                myMbox.Top = e.Y + iX1 + 20
+                myMbox.Left = e.X + iX1
+                myMbox.Top = e.Y + iY1 + 20
                 myMbox.Show()
                 myMbox.Focus()
             Else
