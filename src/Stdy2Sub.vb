@@ -375,8 +375,7 @@ Friend Class Stdy2Sub
 		ElseIf (7 <= Index And Index <= 8) Then 
 			' The title's last word is the current zoom label, such as "100%" or "等倍".
 			If kSyksyo = 0 Or strBuff(UBound(strBuff)) = "100%" Then 
-				Dim Rtn As MsgBoxResult
-				Rtn = MsgBox("等倍か100%のとき回転不可")
+				MsgBox("等倍か100%のとき回転不可")
 				Exit Sub
 			End If
 		End If
@@ -758,9 +757,7 @@ L0:
 		matrix.Matrix44 = 1.0F
 		attr.SetColorMatrix(matrix)
 		ImgMoGra.Clear(Me.BackColor)
-		With argImg
-			ImgMoGra.DrawImage(argImg, New Rectangle(New Point(0, 0), argImg.Size), 0, 0, argImg.Width, argImg.Height, GraphicsUnit.Pixel, attr)
-		End With
+		ImgMoGra.DrawImage(argImg, New Rectangle(New Point(0, 0), argImg.Size), 0, 0, argImg.Width, argImg.Height, GraphicsUnit.Pixel, attr)
 		Return ImgMoMap
 	End Function
 End Class

@@ -210,7 +210,6 @@ Friend Class StdyFrm
                         End If
                         ' subPict1Hi drew its own copy, so the full-size bitmap is released here.
                         wBit1.Dispose()
-                        weFS.Close()
                     End Using
                 Catch ex As Exception
                     wext = "ｴﾗｰ"
@@ -250,9 +249,7 @@ lbl091:
         argMoj = "no"
 
         Dim weImg As Bitmap = Bitmap.FromFile(IO.Path.GetFullPath(argNam))
-        Dim iii, UB1, iX1, iY1, iUU As Integer
-        Dim imaOut1 As Image
-        Dim buf(8) As Byte
+        Dim UB1, iX1, iY1 As Integer
         Dim wex As String
 
         '指定されたプロパティが存在している？
@@ -625,7 +622,6 @@ L0:
     Private Sub subRef21()
         Dim ee As Integer
         Dim wCnt As Integer
-        Dim wSt2 As String
         Dim wstr As String = ""
         Dim FExt As String
         Dim wNm As String

@@ -11,7 +11,7 @@ Public Class stdy3sub
 
         fnCnt = 0
 
-        Dim nn, ext, cmp1 As String
+        Dim ext, cmp1 As String
 
         For ii As Integer = 0 To StdyFrm.FList1.Items.Count - 1
             cmp1 = StdyFrm.FList1.Items(ii)
