@@ -40,7 +40,7 @@ Friend Class myFiSel
 		' Setting the text raises TextChanged, which resets filLIST.Pattern to "*.*", so the list
 		' starts with every file shown.
 		Combo1.Text = "*.*"
-		Combo1.Items.Add((Combo1.Text))
+		Combo1.Items.Add(Combo1.Text)
 		
 		
 		' If the drive or folder cannot be set, the lines below take whatever the controls still
@@ -66,7 +66,7 @@ Friend Class myFiSel
 	
 	Private Sub Drive1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Drive1.SelectedIndexChanged
 		
-		On Error GoTo Err_Renamed
+		On Error GoTo L0
 		
 		
 		LabDebug.Text = ""
@@ -80,7 +80,7 @@ Friend Class myFiSel
 		
 		Exit Sub
 		
-Err_Renamed: 
+L0: 
 		LabDebug.Text = "選択不可。"
 		Debug.Print(" <myFiSel><Drive1_Change> Err#=" & Err.Number)
 	End Sub
@@ -136,7 +136,7 @@ Err_Renamed:
 			If Combo1.Text = Microsoft.VisualBasic.Compatibility.VB6.Support.GetItemString(Combo1, Combo1_ii - 1) Then Exit Sub
 		Next Combo1_ii
 		
-		Combo1.Items.Add((Combo1.Text))
+		Combo1.Items.Add(Combo1.Text)
 	End Sub
 	
 	Private Sub filLIST_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles filLIST.SelectedIndexChanged
