@@ -81,16 +81,16 @@ Friend Class Stdy2Sub
 				' This constructor asks for read and write access, so a read-only file fails here.
 				' It is then opened for reading only below, and the title is marked ReadOnly.
 				' The picture is copied while its stream is open, so it stays drawable once the stream closes.
-				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open)
-					TheImg = New Bitmap(System.Drawing.Image.FromStream(fs))
+				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open), img As Image = System.Drawing.Image.FromStream(fs)
+					TheImg = New Bitmap(img)
 					fs.Close()
 				End Using
 				kReaded = 1
 			Catch ex As Exception 
 			End Try
 			If kReaded = 0 Then 
-				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-					TheImg = New Bitmap(System.Drawing.Image.FromStream(fs))
+				Using fs As New System.IO.FileStream(GazoFile, System.IO.FileMode.Open, System.IO.FileAccess.Read), img As Image = System.Drawing.Image.FromStream(fs)
+					TheImg = New Bitmap(img)
 				End Using
 				Me.Text = Me.Text & " ←ReadOnly"
 			End If

@@ -48,8 +48,8 @@ Public Class stdy3sub
         pstu = StdyFrm.Text00.Text & "\" & fnTb(1)
         ' A file moved or deleted since the folder was listed is skipped.
         Try
-            Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
-                PictureBox1.Image = New Bitmap(Image.FromStream(fs))
+            Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read), img As Image = Image.FromStream(fs)
+                PictureBox1.Image = New Bitmap(img)
             End Using
         Catch ex As Exception
         End Try
@@ -130,9 +130,9 @@ Public Class stdy3sub
         pstu = StdyFrm.Text00.Text & "\" & fnTb(fnNow)
         ' A file moved or deleted since the folder was listed is skipped, and the last picture stays.
         Try
-            Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read)
+            Using fs As New System.IO.FileStream(pstu, IO.FileMode.Open, IO.FileAccess.Read), img As Image = Image.FromStream(fs)
                 Dim oldImg As Image = PictureBox1.Image
-                PictureBox1.Image = New Bitmap(Image.FromStream(fs))
+                PictureBox1.Image = New Bitmap(img)
                 oldImg.Dispose()
             End Using
         Catch ex As Exception
